@@ -237,6 +237,13 @@ Partial Public Class frmApplicationCapture
     End Function
 
     ''' <summary>
+    ''' Captures the whole area the overlay spans, through GetScreenShot_Select.
+    ''' </summary>
+    Private Function GetScreenShot_All(ByRef Item As Image) As Boolean
+        Return GetScreenShot_Select(Item, Me.Left, Me.Top, m_Width, m_Height)
+    End Function
+
+    ''' <summary>
     ''' Only a process whose main window handle is the chosen window matches. Secondary browser
     ''' windows give an empty URL.
     ''' </summary>

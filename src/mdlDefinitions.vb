@@ -248,7 +248,7 @@ Module mdlDefinitions
         Dim Scheme As String()
         Try
             With New WebClient
-                Txt = .DownloadString(m_def_ServerConfig)
+                Txt = .DownloadString(My.Settings.ServerConfig)
                 .Dispose()
             End With
             Scheme = Split(Txt, vbCrLf)

@@ -43,6 +43,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.reportcenter.example/ibb/server2.txt")> _
+        Public ReadOnly Property ServerConfig() As String
+            Get
+                Return CType(Me("ServerConfig"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
