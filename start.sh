@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Builds SeldaNor and its stand-ins, starts the report-center stand-in (stubs/ReportCenter) on
-# 127.0.0.1, points the program's server list at it, and starts the program under Mono.
+# 127.0.0.1, points the program's server list at it, and starts the program under Mono with the
+# stand-in browser engine (stubs/BrowserEngine).
 # Needs DISPLAY and a system tray (e.g. trayer). Settings, all optional:
 #   SELDANOR_PORT      the stand-in's port (8765)
 #   SELDANOR_DATA      the stand-in's data folder, where reports arrive (~/.local/share/SeldaNor/ReportCenter)
@@ -10,6 +11,7 @@ set -eu
 cd "$(dirname "$0")"
 dotnet build src/SeldaNor.vbproj -nologo -v q
 dotnet build stubs/ReportCenter/ReportCenter.vbproj -nologo -v q
+dotnet build stubs/BrowserEngine/BrowserEngine.vbproj -nologo -v q
 port="${SELDANOR_PORT:-8765}"
 data="${SELDANOR_DATA:-$HOME/.local/share/SeldaNor/ReportCenter}"
 mono stubs/ReportCenter/bin/Debug/net48/ReportCenter.exe "$port" "$data" "${SELDANOR_IDENTITY-홍길동-1-1234567890123}" &
@@ -18,5 +20,5 @@ trap 'kill $stub' EXIT
 until (echo > "/dev/tcp/127.0.0.1/$port") 2>/dev/null; do sleep 0.2; done
 app=src/bin/Debug/net48
 sed -i "s|<value>[^<]*server[^<]*\.txt</value>|<value>http://127.0.0.1:$port/ibb/server.txt</value>|" "$app/SeldaNor.exe.config"
-export LANG=ko_KR.UTF-8 MONO_IOMAP=all
+export LANG=ko_KR.UTF-8 MONO_IOMAP=all MONO_BROWSER_ENGINE=webkit MONO_PATH="$PWD/stubs/BrowserEngine/bin/Debug/net48"
 mono "$app/SeldaNor.exe"

@@ -288,14 +288,14 @@ Public Class frmApplicationOption
             If rSettings(rIndex).Length = 0 Then '항목 별 내용이 없으면 빈 공백을 추가합니다.
                 rSettings(rIndex) = " "
             End If
-            rResult = SecureEncrypt("<ENCRYPTION_KEY>", rSettings(rIndex), rSavingStrings(rIndex))
+            rResult = SecureEncrypt(g_def_SecureKey, rSettings(rIndex), rSavingStrings(rIndex))
             ' Any encryption failure leaves before the registry is touched. Nothing is written,
             ' and the form stays open with no message.
             If rResult = False Then
                 Exit Sub
             End If
             ' The already-encrypted text is encrypted again and stored 19 slots later.
-            rResult = SecureEncrypt("<ENCRYPTION_KEY>", rSavingStrings(rIndex), rSavingStrings(rIndex + (rSettings.Count() - 1)))
+            rResult = SecureEncrypt(g_def_SecureKey, rSavingStrings(rIndex), rSavingStrings(rIndex + (rSettings.Count() - 1)))
             If rResult = False Then
                 Exit Sub
             End If
