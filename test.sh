@@ -4,6 +4,7 @@
 set -eu
 cd "$(dirname "$0")"
 dotnet build tests/SeldaNor.Tests.vbproj -nologo -v q
+gcc -shared -fPIC -o tests/bin/Debug/net48/libuser32.so stubs/user32/user32.c -lX11 -lXtst
 RUNNER="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 export LANG=ko_KR.UTF-8 MONO_IOMAP=all HOME="$(mktemp -d)" MONO_BROWSER_ENGINE=webkit MONO_PATH="$PWD/stubs/BrowserEngine/bin/Debug/net48"
 status=0

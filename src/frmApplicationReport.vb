@@ -244,7 +244,7 @@ Public Class frmApplicationReport
         m_Parameter = m_Parameter & "&iPin=" & Db2SpecialCharacters(m_UserProfile.iPin)
         If m_UserProfile.Sex = 1 Then
             m_Parameter = m_Parameter & "&sex=CS15000010"
-        ElseIf m_UserProfile.Sex = 1 Then
+        ElseIf m_UserProfile.Sex = 2 Then
             m_Parameter = m_Parameter & "&sex=CS15000020"
         End If
         m_Parameter = m_Parameter & "&phone=" & Db2SpecialCharacters(m_UserProfile.Phone)
