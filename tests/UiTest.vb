@@ -149,4 +149,24 @@ Module UiTest
                                                 End Sub),
                 Press("Yes"), Press("Yes"), Press("OK")}
     End Function
+
+    ''' <summary>A complete profile as the settings form stores it: Option01 .. Option19 in order.</summary>
+    Public Function ValidProfile() As String()
+        Return {"1", "", "홍길동", "1", "3", "1990-05-06", "0", "0", "0", "secret123", "0", "파랑", "", "", "", "", "", "", "False"}
+    End Function
+
+    ''' <summary>Stores Values as the settings form does: each encrypted once, and again 19 slots later.</summary>
+    Public Sub StoreProfile(ByVal Values As String())
+        ResetProfile()
+        Dim Settings As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(g_OptionSettingsRegistryKey)
+        For Index As Integer = 1 To 19
+            Dim Once As String = "", Twice As String = ""
+            SecureEncrypt(g_def_SecureKey, If(Values(Index - 1).Length = 0, " ", Values(Index - 1)), Once)
+            SecureEncrypt(g_def_SecureKey, Once, Twice)
+            Settings.SetValue("Option" & Index.ToString("00"), Once)
+            Settings.SetValue("Option" & (Index + 19).ToString("00"), Twice)
+        Next
+        Settings.Close()
+        SetPassword(Values(9))
+    End Sub
 End Module
