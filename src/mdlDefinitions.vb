@@ -559,6 +559,7 @@ Module mdlDefinitions
                 If Scheme.Count = 2 Then
                     pLocation.X = Scheme(0)
                     pLocation.Y = Scheme(1)
+                    Form.StartPosition = FormStartPosition.Manual
                     Form.Location = pLocation
                 End If
             End If
