@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Linq
-Imports System.Reflection
 
 Public Class CaptureTests
     <Fact>
@@ -23,8 +22,7 @@ Public Class CaptureTests
         Assert.True(WaitFor(Function() Not Overlay.m_Timer.Enabled))
         If ClickOn IsNot Nothing Then
             Cursor.Position = New Point(ClickOn.Left + ClickOn.Width \ 2, ClickOn.Top + ClickOn.Height \ 2)
-            Overlay.m_PictureBox.GetType().GetMethod("OnMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).
-                Invoke(Overlay.m_PictureBox, {New MouseEventArgs(MouseButtons.Left, 1, Cursor.Position.X, Cursor.Position.Y, 0)})
+            Raise(Overlay.m_PictureBox, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, Cursor.Position.X, Cursor.Position.Y, 0))
         End If
         Overlay.m_ToolStripMenuItem_Select.PerformClick()
         Assert.True(Overlay.IsDisposed)
@@ -59,7 +57,7 @@ Public Class CaptureTests
                   Dim Preview As New frmApplicationPaint With {.Image = New Bitmap(200, 100)}
                   Preview.Show()
                   Preview.m_TrackBar.Value = 100
-                  Preview.GetType().GetMethod("m_TrackBar_MouseUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Preview, {Nothing, Nothing})
+                  Raise(Preview.m_TrackBar, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
                   Assert.Equal(New Size(200, 100), Preview.Size)
                   Preview.m_Button_Ok.PerformClick()
                   Dim Report As frmApplicationReport = OpenForm(Of frmApplicationReport)()

@@ -1,12 +1,7 @@
 Imports System.IO
 Imports System.Linq
-Imports System.Reflection
 
 Public Class ReportTests
-    Private Shared Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
-        Target.GetType().GetMethod(Method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {Args.GetType()}, Nothing).Invoke(Target, {Args})
-    End Sub
-
     Private Shared Function Evidence(ByVal Name As String, ByVal Size As Long) As String
         Dim Folder As String = Path.Combine(Path.GetTempPath(), "evidence-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Folder)
@@ -209,7 +204,7 @@ Public Class ReportTests
                                                                             Asked = True
                                                                             Check.m_Button_Cancel.PerformClick()
                                                                         End Sub))
-                  CType(Main.GetType().GetField("_m_ToolStripMenuItem_" & Item, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Main), ToolStripMenuItem).PerformClick()
+                  Call If(Item = "Report", Main.m_ToolStripMenuItem_Report, Main.m_ToolStripMenuItem_Capture).PerformClick()
                   Assert.Equal({"환경설정이 수행되지 않았거나 환경설정에 오류가 있습니다. 확인 후 이용하시기 바랍니다."}, Messages)
                   Assert.True(Asked)
                   Assert.Null(OpenForm(Of frmApplicationReport)())

@@ -1,12 +1,7 @@
 Imports System.IO
 Imports System.Linq
-Imports System.Reflection
 
 Public Class SettingsTests
-    Private Shared Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
-        Target.GetType().GetMethod(Method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {Args.GetType()}, Nothing).Invoke(Target, {Args})
-    End Sub
-
     Private Shared Function SignIn(ByVal Password As String) As Func(Of Boolean)
         Return OnForm(Of frmApplicationValidation)(Sub(Check)
                                                        Check.m_TextBox.Text = Password

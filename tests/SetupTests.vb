@@ -88,8 +88,7 @@ Public Class SetupTests
                       Main.m_ToolStripMenuItem_Help.PerformClick()
                       Main.m_ToolStripMenuItem_Result.PerformClick()
                       Dim Settings As New frmApplicationOption()
-                      Settings.m_LinkLabel.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
-                          Invoke(Settings.m_LinkLabel, {New LinkLabelLinkClickedEventArgs(Nothing)})
+                      Raise(Settings.m_LinkLabel, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
                       Assert.True(WaitFor(Function() {"center", "help", "result", "person"}.All(Function(Page) Center.Logged("GET /ibb/" & Page & ".html -> 200"))))
                       Main.m_NotifyIcon.Dispose()
                   End Sub)

@@ -1,11 +1,6 @@
 Imports System.Linq
-Imports System.Reflection
 
 Public Class TrayTests
-    Private Shared Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
-        Target.GetType().GetMethod(Method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {Args.GetType()}, Nothing).Invoke(Target, {Args})
-    End Sub
-
     Private Shared Function Search(ByVal Finder As frmZipAddressFinder, ByVal Sido As Integer, ByVal Style As Integer, ByVal Text As String) As String()
         Finder.m_ComboBox.SelectedIndex = Sido
         Finder.m_ComboBox_Zip.SelectedIndex = Style
