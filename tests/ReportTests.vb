@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Linq
 
 Public Class ReportTests
     Private Shared Function Evidence(ByVal Name As String, ByVal Size As Long) As String

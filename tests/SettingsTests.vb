@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Linq
 
 Public Class SettingsTests
     Private Shared Function SignIn(ByVal Password As String) As Func(Of Boolean)

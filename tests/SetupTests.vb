@@ -1,5 +1,3 @@
-Imports System.Linq
-
 Public Class SetupTests
     Private Const Identity As String = "홍길동-1-1234567890123"
 

@@ -1,5 +1,3 @@
-Imports System.Linq
-
 Public Class TrayTests
     Private Shared Function Search(ByVal Finder As frmZipAddressFinder, ByVal Sido As Integer, ByVal Style As Integer, ByVal Text As String) As String()
         Finder.m_ComboBox.SelectedIndex = Sido
