@@ -162,7 +162,7 @@ Public Class Element
     Public ReadOnly Property TagName As String Implements IElement.TagName
     Public Property Disabled As Boolean Implements IElement.Disabled
     Public ReadOnly Property ContentStream As System.IO.Stream Implements IElement.ContentStream
-    Public Function AppendChild(ByVal child As IElement) As IElement Implements IElement.AppendChild
+    Public Overloads Function AppendChild(ByVal child As IElement) As IElement Implements IElement.AppendChild
         Return Nothing
     End Function
     Public Sub Blur() Implements IElement.Blur

@@ -10,6 +10,7 @@ namespace Mono.WebKit
 {
 	public abstract class EngineEvents : IWebBrowser
 	{
+#pragma warning disable 0067 // only the load events are raised
 		public event NodeEventHandler KeyDown, KeyPress, KeyUp, MouseClick, MouseDoubleClick, MouseDown, MouseEnter, MouseLeave, MouseMove, MouseUp;
 		public event EventHandler Focus;
 		public event CreateNewWindowEventHandler CreateNewWindow;
@@ -22,6 +23,7 @@ namespace Mono.WebKit
 		public event SecurityChangedEventHandler SecurityChanged;
 		public event ContextMenuEventHandler ContextMenuShown;
 		public event NavigationRequestedEventHandler NavigationRequested;
+#pragma warning restore 0067
 
 		/// <summary>Reports a finished load of Uri as a real engine does: started, committed, finished.</summary>
 		protected void OnLoaded (string uri)
