@@ -125,6 +125,7 @@ Partial Class frmApplicationReport
         '
         Me.m_ListView.AllowDrop = True
         Me.m_ListView.CheckBoxes = True
+        Me.m_ListView.ContextMenuStrip = Me.m_ContextMenuStrip
         Me.m_ListView.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.m_ColumnHeader_FileName})
         Me.m_TableLayoutPanel.SetColumnSpan(Me.m_ListView, 3)
         Me.m_ListView.Dock = System.Windows.Forms.DockStyle.Fill

@@ -128,13 +128,18 @@ Public Class ReportTests
                   Dim Report As New frmApplicationReport()
                   Report.Show()
                   Drop(Report, Files)
-                  Answer("OK")
-                  Report.m_ToolStripMenuItem_RemoveItems.PerformClick()
-                  Assert.Equal({"삭제할 파일을 선택하시기 바랍니다."}, Messages)
-                  Report.m_ToolStripMenuItem_SelectAll.PerformClick()
-                  Assert.Equal(3, Report.m_ListView.CheckedItems.Count)
-                  Report.m_ToolStripMenuItem_DeselectAll.PerformClick()
-                  Assert.Equal(0, Report.m_ListView.CheckedItems.Count)
+                  Dim Menu As ContextMenuStrip = Report.m_ListView.ContextMenuStrip
+                  Dim Offered As New List(Of String)
+                  Dim Click As Func(Of String, Integer) =
+                      Function(Item)
+                          Menu.Show(Report.m_ListView, Point.Empty)
+                          Offered.Add(String.Join(" ", Menu.Items.OfType(Of ToolStripMenuItem)().Where(Function(x) x.Enabled).Select(Function(x) x.Text)))
+                          Menu.Items(Item).PerformClick()
+                          Return Report.m_ListView.CheckedItems.Count
+                      End Function
+                  Assert.Equal(3, Click("m_ToolStripMenuItem_SelectAll"))
+                  Assert.Equal(0, Click("m_ToolStripMenuItem_DeselectAll"))
+                  Assert.Equal({"전체 선택(&A) 파일 추가(&P).", "전체 선택 해제(&D) 파일 추가(&P). 파일 삭제(&R)"}, Offered)
                   Report.m_ListView.Items(1).Checked = True
                   Answer("No")
                   Raise(Report.m_LinkLabel_Remove, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
