@@ -66,6 +66,11 @@ Public Class ReportTests
                       Dim Gone As String = Evidence("gone.txt", 10)
                       Dim Report As New frmApplicationReport()
                       Report.Show()
+                      Dim DropOnly As Action(Of String) =
+                          Sub(Path)
+                              Report.m_ListView.Items.Clear()
+                              Drop(Report, Path)
+                          End Sub
                       Dim Cases As Action() = {
                           Sub() Report.m_CcTextBox_Url.Text = "",
                           Sub()
@@ -78,21 +83,11 @@ Public Class ReportTests
                               Drop(Report, Gone)
                               File.Delete(Gone)
                           End Sub,
+                          Sub() DropOnly(Evidence("empty.txt", 0)),
+                          Sub() DropOnly(Evidence(New String("가"c, 51) & ".txt", 10)),
+                          Sub() DropOnly(Evidence("big.bin", 30000001)),
                           Sub()
-                              Report.m_ListView.Items.Clear()
-                              Drop(Report, Evidence("empty.txt", 0))
-                          End Sub,
-                          Sub()
-                              Report.m_ListView.Items.Clear()
-                              Drop(Report, Evidence(New String("가"c, 51) & ".txt", 10))
-                          End Sub,
-                          Sub()
-                              Report.m_ListView.Items.Clear()
-                              Drop(Report, Evidence("big.bin", 30000001))
-                          End Sub,
-                          Sub()
-                              Report.m_ListView.Items.Clear()
-                              Drop(Report, Good)
+                              DropOnly(Good)
                               g_URL_Data_Insert = Center.Url("notice.txt")
                           End Sub}
                       Dim Checked As New List(Of String)
