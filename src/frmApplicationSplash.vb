@@ -35,7 +35,8 @@ Public Class frmApplicationSplash
         Else
             _WinForm = New SeldaNor.frmApplicationValidation
             CType(_WinForm, SeldaNor.frmApplicationValidation).Item = "개인정보보호를 위하여 프로그램 실행 시 사용자 인증과정을 거치게 됩니다."
-            If _WinForm.ShowDialog <> DialogResult.OK Then Exit Sub
+            ' A sign-in that is cancelled or closed ends the program as well.
+            If _WinForm.ShowDialog <> DialogResult.OK Then End
         End If
 
         _Notice = Nothing

@@ -57,6 +57,35 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub CancelledSignInEndsTheProgramBeforeTheNotice()
+        ' The program ends with End, which would end the tests too, so it runs as a process of its
+        ' own here, on the same registry, and the sign-in, centred on the screen, is cancelled with
+        ' Escape through xdotool (without a window manager, keys go to the window under the pointer).
+        Using Center As New ReportCenterStub()
+            StoreProfile(ValidProfile())
+            Dim Built As String = GetType(frmApplicationSplash).Assembly.Location
+            Dim Exe As String = Path.Combine(Path.GetTempPath(), "SeldaNor-" & Guid.NewGuid().ToString("N"), "SeldaNor.exe")
+            Directory.CreateDirectory(Path.GetDirectoryName(Exe))
+            For Each Part As String In Directory.GetFiles(Path.GetDirectoryName(Built), "*.dll").Concat({Built})
+                File.Copy(Part, Path.Combine(Path.GetDirectoryName(Exe), Path.GetFileName(Part)))
+            Next
+            File.WriteAllText(Exe & ".config", Text.RegularExpressions.Regex.Replace(File.ReadAllText(Built & ".config"), "<value>[^<]*</value>", "<value>" & Center.Url("server.txt") & "</value>"))
+            Using Program As Process = Process.Start(New ProcessStartInfo("mono", """" & Exe & """") With {.UseShellExecute = False})
+                Try
+                    Dim Whole As Rectangle = Screen.PrimaryScreen.Bounds
+                    Assert.True(WaitFor(Function()
+                                            Process.Start("xdotool", String.Format("mousemove {0} {1} key Escape", Whole.X + Whole.Width \ 2, Whole.Y + Whole.Height \ 2)).WaitForExit()
+                                            Return Program.WaitForExit(500)
+                                        End Function, 30))
+                    Assert.False(Center.Logged("notice.txt"))
+                Finally
+                    If Not Program.HasExited Then Program.Kill()
+                End Try
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SettingsFromTheTrayShowEverySavedValueAgain()
         RunUi(Sub()
                   StoreProfile(ValidProfile())
