@@ -133,10 +133,11 @@ Public Class frmZipAddressFinder
             _URL_Query_Zip.Dispose()
 
             arr_r = Split(ResponseString, vbLf) : arr_row = Split(ResponseString, vbCrLf)
-            If arr_row.Count < 1 Then
+            ' Split always gives one element at least: one means no CRLF, and an empty body no data.
+            If arr_row.Count < 2 Then
                 arr_row = Split(ResponseString, vbLf)
             End If
-            If arr_row.Count < 1 Then
+            If ResponseString.Trim.Length = 0 Then
                 MsgBox("조건에 해당하는 데이터가 존재하지 않습니다.", MsgBoxStyle.Exclamation)
                 Call ResetComponentStatus(True) : Exit Sub
             End If
@@ -165,7 +166,7 @@ Public Class frmZipAddressFinder
                 End If
             Next
             Call ResetComponentStatus(True)
-        Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.Critical) : Call ResetComponentStatus(True)
+        Catch ex As Exception : _URL_Query_Zip.Dispose() : MsgBox(ex.Message, MsgBoxStyle.Critical) : Call ResetComponentStatus(True)
         End Try
     End Sub
 

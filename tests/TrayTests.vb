@@ -14,9 +14,11 @@ Public Class TrayTests
                       ResetProfile()
                       GetServerConfig()
                       Dim Found As String() = Nothing, Other As String() = Nothing, Lot As String = Nothing
-                      Dim NoSido As String() = Nothing, NoText As String() = Nothing
+                      Dim NoSido As String() = Nothing, NoText As String() = Nothing, NoRows As String() = Nothing
                       Steps(OnForm(Of frmZipAddressFinder)(Sub(Finder)
                                                                Found = Search(Finder, 1, 0, "새빛")
+                                                               Answer("OK")
+                                                               NoRows = Search(Finder, 1, 0, "없는길").Concat(Messages).ToArray()
                                                                Other = Search(Finder, 1, 1, "누리동")
                                                                Finder.m_ListView.Items(0).Selected = True
                                                                Raise(Finder.m_ListView, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
@@ -34,6 +36,7 @@ Public Class TrayTests
                       Assert.Equal({"04520 서울특별시 중구 누리동 22-1", "04521 서울특별시 중구 누리동 40-6"}, Other)
                       Assert.Equal("도로명주소:서울특별시 중구 한울길 7 (누리동)", Lot)
                       Assert.Equal(Other, NoText)
+                      Assert.Equal({"조건에 해당하는 데이터가 존재하지 않습니다."}, NoRows)
                       Assert.Equal({"시/도를 선택하여주세요."}, Messages)
                       Assert.Equal("04521", Settings.m_CcTextBox_AddressZip.Text)
                       Assert.Equal("서울특별시 중구 한울길 31 (누리동)", Settings.m_CcTextBox_AddressMain.Text)
