@@ -18,7 +18,8 @@ Public Class WebPageCapture
 
     ''' <summary>
     ''' WebBrowser needs an STA thread; Join blocks the caller until capture ends, and m_Bitmap
-    ''' keeps its earlier value if no matching DocumentCompleted fires.
+    ''' keeps its earlier value if no matching DocumentCompleted fires, or is Nothing if the
+    ''' capture failed.
     ''' </summary>
     Public Function Capture() As Bitmap
         Dim thrd As Thread = New Thread(New ThreadStart(AddressOf Me.Capture_Interal))
@@ -63,15 +64,17 @@ Public Class WebPageCapture
             End While
 
         Catch ex As Exception
-            Throw ex
+            ' Nothing handles an exception on this thread, so the failure reaches the caller as
+            ' no bitmap.
+            m_Bitmap = Nothing
         Finally
             _WebBrowser.Dispose()
         End Try
     End Sub
 
     Private Sub WebBrowser_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
-        ' Also fires for frames; only documents whose URL contains m_URL are measured.
-        If InStr(e.Url.ToString, m_URL) = 0 Then Exit Sub
+        ' Also fires for frames; only the browser's own document, wherever m_URL led, is measured.
+        If Not e.Url.Equals(CType(sender, WebBrowser).Url) Then Exit Sub
 
         Dim _WebBrowser As WebBrowser = sender
 
@@ -94,7 +97,9 @@ Public Class WebPageCapture
             m_Bitmap = New Bitmap(m_Width, m_Height)
             _WebBrowser.BringToFront()
             _WebBrowser.DrawToBitmap(m_Bitmap, _WebBrowser.Bounds)
+            Dim _Drawn As Bitmap = m_Bitmap
             m_Bitmap = m_Bitmap.GetThumbnailImage(m_Width, m_Height, Nothing, New System.IntPtr)
+            _Drawn.Dispose()
         End With
 
     End Sub
@@ -140,8 +145,13 @@ Public Class WebPageCapture
                     ' its first occurrence.
                     TextArray2(0) = Mid(DocumentText, InStr(DocumentText.ToLower, TextArray2(0)), TextArray2(0).Length)
 
-                    ' "/top.html" under host "a.b" gives "a.b/top.html", with no scheme.
-                    If Mid(TextArray2(0).Trim, 1, 1) = "/" Then TextArray2(0) = GetDomain(URL) + TextArray2(0).Trim
+                    ' "/top.html" under host "a.b" gives "a.b/top.html", with no scheme; any other
+                    ' source is resolved against the frameset's own address, as a browser does.
+                    If Mid(TextArray2(0).Trim, 1, 1) = "/" Then
+                        TextArray2(0) = GetDomain(URL) + TextArray2(0).Trim
+                    Else
+                        TextArray2(0) = New Uri(New Uri(IIf(InStr(URL, "//") = 0, "http://" + URL, URL)), TextArray2(0).Trim).AbsoluteUri
+                    End If
 
                     If InStr(TextArray2(0).Trim.ToLower, ".naver.com/") > 0 Then
                         _WebBrowser.Navigate(TextArray2(0).Trim, "_self", Nothing, "Referer: http://search.naver.com/" & vbCrLf)
@@ -162,6 +172,7 @@ Public Class WebPageCapture
                 End If
             End If
         Next
+        _WebBrowser.Dispose()
 
     End Sub
 

@@ -19,6 +19,7 @@ Public Class frmApplicationReport
     Private m_MaxSize As Integer
     Private m_Processing As Boolean = False
     Private WithEvents m_WebClient As WebClient
+    Private m_UploadError As Exception
 #End Region
 
 #Region "이벤트 처리기"
@@ -101,7 +102,7 @@ Public Class frmApplicationReport
     End Sub
 
     Private Sub m_LinkLabel_Append_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles m_LinkLabel_Append.LinkClicked
-        If m_ListView.Items.Count > 10 Then
+        If m_ListView.Items.Count >= 10 Then
             MsgBox("증거자료는 10개 이내로 제한됩니다.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -297,11 +298,12 @@ Public Class frmApplicationReport
 
             For i As Integer = 1 To Item.ProcessFile.Count - 1
                 StateChanged(String.Format("{0} 파일을 전송하고 있습니다...", Item.ProcessFile(i).Value))
-                UploadFile(g_URL_File_Upload & "?upload_realname=" & Db2SpecialCharacters(Item.ProcessFile(i).Up_Value), Item.ProcessFile(i).Path)
+                If Not UploadFile(g_URL_File_Upload & "?upload_realname=" & Db2SpecialCharacters(Item.ProcessFile(i).Up_Value), Item.ProcessFile(i).Path) Then Return False
             Next i
 
             Return True
         Catch ex As Exception
+            m_WebClient.Dispose()
             MsgBox(ex.Message, MsgBoxStyle.Critical)
             Return False
         End Try
@@ -429,11 +431,11 @@ Public Class frmApplicationReport
 
     End Sub
 
-    Public Sub UploadFile(ByVal url As String, ByVal path As String)
+    Public Function UploadFile(ByVal url As String, ByVal path As String) As Boolean
         If url.Length = 0 Then
-            Exit Sub
+            Exit Function
         ElseIf path.Length = 0 Then
-            Exit Sub
+            Exit Function
         End If
 
         Try
@@ -442,14 +444,17 @@ Public Class frmApplicationReport
             ServicePointManager.ServerCertificateValidationCallback = AddressOf CertificationCallback
             m_Processing = True
             m_WebClient.UploadFileAsync(m_URL, "POST", path.Trim)
-            While m_WebClient.IsBusy
+            ' UploadFileCompleted clears m_Processing and keeps the upload's error, if any.
+            While m_Processing
                 Thread.Sleep(1)
                 Application.DoEvents()
             End While
+            If m_UploadError IsNot Nothing Then Throw m_UploadError
+            Return True
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
-    End Sub
+    End Function
 
     Private Sub m_WebClient_UploadProgressChanged(ByVal sender As Object, ByVal e As System.Net.UploadProgressChangedEventArgs) Handles m_WebClient.UploadProgressChanged
         Dim m_Result As Integer = 0
@@ -464,8 +469,10 @@ Public Class frmApplicationReport
     End Sub
 
     Private Sub m_WebClient_UploadFileCompleted(ByVal sender As Object, ByVal e As System.Net.UploadFileCompletedEventArgs) Handles m_WebClient.UploadFileCompleted
+        m_UploadError = e.Error
         m_WebClient.Dispose()
         m_ProgressBar.Value = 0
+        m_Processing = False
     End Sub
 #End Region
 
@@ -502,20 +509,27 @@ Public Class frmApplicationReport
         m_RegisterImageGraphics.FillRectangle(Brushes.White, 0, 0, m_CaptureImage.Width - 1, 19)
         m_RegisterImageGraphics.DrawString(url, m_RegisterImageFont, Brushes.Black, 3, 3)
         m_RegisterImageGraphics.DrawRectangle(Pens.Black, 0, 0, m_CaptureImage.Width - 1, 19)
-        m_RegisterImageGraphics.DrawImage(m_CaptureImage, 0, 20, m_CaptureImage.Width, m_CaptureImage.Height + 20)
+        m_RegisterImageGraphics.DrawImage(m_CaptureImage, 0, 20, m_CaptureImage.Width, m_CaptureImage.Height)
+        m_RegisterImageGraphics.Dispose()
+        m_RegisterImageFont.Dispose()
+        m_CaptureImage.Dispose()
 
         m_frmApplicationPaint = New frmApplicationPaint
         m_frmApplicationPaint.Image = m_RegisterImage
         m_frmApplicationPaint.Mode = True
 
         If m_frmApplicationPaint.ShowDialog <> Windows.Forms.DialogResult.OK Then
+            m_frmApplicationPaint.Dispose()
+            m_RegisterImage.Dispose()
             StateChanged("준비")
             Exit Sub
         End If
+        m_frmApplicationPaint.Dispose()
 
         StateChanged("캡쳐 이미지를 저장하고 있습니다...")
         m_RegisterFileName(0) = IO.Path.GetTempPath & "IBB-" & Format(Now, "yyyyMMddHHmmss") & ".jpg"
         m_RegisterImage.Save(m_RegisterFileName(0), Imaging.ImageFormat.Jpeg)
+        m_RegisterImage.Dispose()
 
         If m_RegisterFileName(0).Length <> 0 Then
             AppendFiles(m_RegisterFileName)

@@ -89,11 +89,15 @@ Public Class ReportTests
                           Sub()
                               DropOnly(Good)
                               g_URL_Data_Insert = Center.Url("notice.txt")
+                          End Sub,
+                          Sub()
+                              g_URL_Data_Insert = Center.Url("insert")
+                              g_URL_File_Upload = "http://127.0.0.1:" & FreePort() & "/ibb/upload"
                           End Sub}
                       Dim Checked As New List(Of String)
                       For Each BadInput As Action In Cases
                           BadInput()
-                          Answer("Yes", "OK", "No")
+                          Answer("Yes", "OK", "Yes")
                           Report.m_Button_Ok.PerformClick()
                           Checked.Add(Messages.First(Function(Text) Text <> "정보를 등록하시겠습니까?"))
                       Next
@@ -103,6 +107,7 @@ Public Class ReportTests
                       Assert.EndsWith("파일 이름의 길이가 최대 허용치인 150바이트를 초과합니다.", Checked(6))
                       Assert.EndsWith("파일의 크기가 최대 허용치인 30,000,000바이트를 초과합니다.", Checked(7))
                       Assert.StartsWith("신고 정보 등록에 실패하였습니다!" & vbCrLf & "0" & vbLf & "불법 유해정보 민원 신고센터 공지사항", Checked(8))
+                      Assert.Contains("Connection refused", Checked(9))
                       Assert.Equal({Good}, Listed(Report))
 
                       Answer("OK")
@@ -163,12 +168,14 @@ Public Class ReportTests
                           End Sub
                       Capture(Center.Url("center.html"), "Cancel")
                       Assert.Empty(Listed(Report))
-                      Capture(Center.Url("center.html"), "OK")
+                      Capture(Center.Url("center.html").Replace("http:", "HTTP:"), "OK")
                       Assert.Equal({"확인(&R) 788"}, Messages)
                       Assert.Matches("IBB-\d{14}\.jpg$", Listed(Report).Single())
                       Assert.True(File.Exists(Listed(Report).Single()))
                       Capture("http://[bad", Nothing)
                       Assert.Equal({"URL 형식이 바르지 않습니다."}, Messages)
+                      Capture(Center.Url("missing.html"), Nothing)
+                      Assert.Equal({"캡쳐할 수 없는 페이지 입니다."}, Messages)
                       Capture("", Nothing)
                       Assert.Empty(Messages)
                       Assert.Single(Listed(Report))

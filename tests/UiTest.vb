@@ -15,25 +15,41 @@ Module UiTest
     Private ReadOnly m_Steps As New List(Of Func(Of Boolean))
     Private m_Responder As Windows.Forms.Timer
 
-    ''' <summary>Runs Body on an STA thread of its own, at most Seconds, and rethrows what it throws.</summary>
+    Private ReadOnly m_Bodies As New Concurrent.BlockingCollection(Of Action)
+    Private m_UiThread As Thread
+
+    ''' <summary>
+    ''' Runs Body on the one STA thread that all tests share, as the program has one UI thread
+    ''' (Mono's WindowsFormsSynchronizationContext posts to the first), at most Seconds, and
+    ''' rethrows what it throws.
+    ''' </summary>
     Public Sub RunUi(ByVal Body As Action, Optional ByVal Seconds As Integer = 90)
         Dim Failure As Exception = Nothing
-        Dim Worker As New Thread(Sub()
-                                     Try
-                                         Body()
-                                     Catch ex As Exception
-                                         Failure = ex
-                                     Finally
-                                         If m_Responder IsNot Nothing Then m_Responder.Dispose() : m_Responder = Nothing
-                                         For Each Open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                             If TypeOf Open Is frmApplicationMain Then CType(Open, frmApplicationMain).m_NotifyIcon.Dispose()
-                                             Open.Dispose()
-                                         Next
-                                     End Try
-                                 End Sub)
-        Worker.SetApartmentState(ApartmentState.STA)
-        Worker.Start()
-        If Not Worker.Join(Seconds * 1000) Then Worker.Abort() : Throw New TimeoutException(String.Join(" / ", Messages))
+        Dim Done As New ManualResetEvent(False)
+        If m_UiThread Is Nothing Then
+            m_UiThread = New Thread(Sub()
+                                        For Each Queued As Action In m_Bodies.GetConsumingEnumerable()
+                                            Queued()
+                                        Next
+                                    End Sub) With {.IsBackground = True}
+            m_UiThread.SetApartmentState(ApartmentState.STA)
+            m_UiThread.Start()
+        End If
+        m_Bodies.Add(Sub()
+                         Try
+                             Body()
+                         Catch ex As Exception
+                             Failure = ex
+                         Finally
+                             If m_Responder IsNot Nothing Then m_Responder.Dispose() : m_Responder = Nothing
+                             For Each Open As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                 If TypeOf Open Is frmApplicationMain Then CType(Open, frmApplicationMain).m_NotifyIcon.Dispose()
+                                 Open.Dispose()
+                             Next
+                             Done.Set()
+                         End Try
+                     End Sub)
+        If Not Done.WaitOne(Seconds * 1000) Then m_UiThread.Abort() : m_UiThread = Nothing : Throw New TimeoutException(String.Join(" / ", Messages))
         If Failure IsNot Nothing Then Throw New Exception(Failure.ToString())
     End Sub
 
