@@ -2,9 +2,9 @@ Public Class frmApplicationMain
 
 #Region "1. 폼 시작 및 종료 이벤트"
     Private Sub frmApplicationMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Every close path, including the Exit menu, asks first. Any answer but Yes cancels the
-        ' close and keeps the tray icon running.
-        If MsgBox("프로그램을 종료하시겠습니까?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then
+        ' Every close path but Windows shutting down, including the Exit menu, asks first. Any
+        ' answer but Yes cancels the close and keeps the tray icon running.
+        If e.CloseReason <> CloseReason.WindowsShutDown AndAlso MsgBox("프로그램을 종료하시겠습니까?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then
             e.Cancel = True : Exit Sub
         End If
 
@@ -40,6 +40,7 @@ Public Class frmApplicationMain
             Case m_ToolStripMenuItem_About.Name
                     Dim frm As Form = New frmApplicationAbout()
                     frm.ShowDialog()
+                    frm.Dispose()
             Case m_ToolStripMenuItem_Capture.Name
                     ' Without valid settings, the user is sent through the password check and
                     ' settings instead.
@@ -52,6 +53,7 @@ Public Class frmApplicationMain
                     Dim frm As Form = New frmApplicationCapture()
                     frm.ShowDialog()
                     frm.BringToFront()
+                    frm.Dispose()
             Case m_ToolStripMenuItem_Exit.Name
                 Me.Close()
             Case m_ToolStripMenuItem_Help.Name
@@ -62,10 +64,12 @@ Public Class frmApplicationMain
             Case m_ToolStripMenuItem_Option.Name
                     Dim frm As Form = New frmApplicationValidation()
                     ' Settings open only after the validation dialog returns OK.
-                    If frm.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                    If frm.ShowDialog() <> Windows.Forms.DialogResult.OK Then frm.Dispose() : Exit Sub
+                    frm.Dispose()
 
                     frm = New frmApplicationOption()
                     frm.ShowDialog()
+                    frm.Dispose()
             Case m_ToolStripMenuItem_Result.Name
                     Dim wb As New WebBrowser()
                     wb.Navigate(g_URL_Result, True)

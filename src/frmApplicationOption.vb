@@ -339,7 +339,7 @@ Public Class frmApplicationOption
             MsgBox("성별을 입력하세요.", MsgBoxStyle.Exclamation)
             Return False
         End If
-        If m_CcTextBox_Password.Text.Length = 0 Then
+        If m_CcTextBox_Password.Text.Trim.Length = 0 Then
             MsgBox("비밀번호를 입력하세요.", MsgBoxStyle.Exclamation)
             m_CcTextBox_Password.Focus()
             Return False
@@ -355,8 +355,8 @@ Public Class frmApplicationOption
             m_CcTextBox_Password.Focus()
             Return False
         End If
-        ' Passwords shorter than six characters are rejected.
-        If m_CcTextBox_Password.Text.Length < 6 Then
+        ' Passwords shorter than six characters, without their outer spaces, are rejected.
+        If m_CcTextBox_Password.Text.Trim.Length < 6 Then
             MsgBox("비밀번호는 최소 8자 이상으로 설정해야 합니다.", MsgBoxStyle.Exclamation)
             m_CcTextBox_Password.Focus()
             Return False

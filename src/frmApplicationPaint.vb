@@ -190,9 +190,10 @@ Public Class frmApplicationPaint
             Me.Width = mWidth
         End If
 
-        ' The position uses only the working area's size. For example, (1040 - 540) / 2 = 250.
-        Me.Top = (mHeight - Me.Height) / 2
-        Me.Left = (mWidth - Me.Width) / 2
+        ' The form is centred in that working area. For example, a 1040-high area that starts at 40
+        ' gives 40 + (1040 - 540) / 2 = 290.
+        Me.Top = Screen.GetWorkingArea(Me.Location).Top + (mHeight - Me.Height) / 2
+        Me.Left = Screen.GetWorkingArea(Me.Location).Left + (mWidth - Me.Width) / 2
     End Sub
 
 

@@ -63,6 +63,7 @@ Public Class frmApplicationRealNameVerification
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         End If
+        objForm.Dispose()
     End Sub
 
     '----------------------------------------------------------------------------------
@@ -84,6 +85,7 @@ Public Class frmApplicationRealNameVerification
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         End If
+        objForm.Dispose()
     End Sub
 
     '----------------------------------------------------------------------------------

@@ -252,7 +252,7 @@ Module mdlDefinitions
                 .Dispose()
             End With
             Scheme = Split(Txt, vbCrLf)
-            If Scheme.Count > 11 Then
+            If Scheme.Count > 10 Then
                 g_URL_Center = Scheme(0)
                 g_URL_Help = Scheme(1)
                 g_URL_Person = Scheme(2)
@@ -435,7 +435,7 @@ Module mdlDefinitions
             ElseIf Registered(19).ToLower.Trim = "false" Then
                 g_Capture = False
             Else
-                If System.Environment.OSVersion.Version.Major > 5 And System.Environment.OSVersion.Version.Minor > 0 Then
+                If System.Environment.OSVersion.Version >= New Version(6, 1) Then
                     g_Capture = True
                 Else
                     g_Capture = False
