@@ -356,7 +356,7 @@ Public Class frmApplicationOption
             Return False
         End If
         ' Passwords shorter than six characters, without their outer spaces, are rejected.
-        If m_CcTextBox_Password.Text.Trim.Length < 6 Then
+        If m_CcTextBox_Password.Text.Trim.Length < g_def_MinimumPasswordLength Then
             MsgBox("비밀번호는 최소 8자 이상으로 설정해야 합니다.", MsgBoxStyle.Exclamation)
             m_CcTextBox_Password.Focus()
             Return False

@@ -172,8 +172,8 @@ Public Class frmApplicationReport
     End Sub
 
     Private Sub InitializeComponents()
-        m_MaxLength = 150
-        m_MaxSize = 30000000
+        m_MaxLength = g_def_FileNameMaxLength
+        m_MaxSize = g_def_FileUploadMaxSize
         Call ResetItems()
         Call InitializeFileRegister()
     End Sub

@@ -16,8 +16,8 @@ Public Class frmApplicationSplash
         Dim _WinForm As Form
         Dim _Notice As mdlDefinitions.NoticeProfileStructure
 
-        g_OptionSettingsRegistryKey = "Software\BRADARO\IBB\\Settings\Option\"
-        g_WindowSettingsRegistryKey = "Software\BRADARO\IBB\\Settings\Window\"
+        g_OptionSettingsRegistryKey = g_def_ApplicationRegistryKey & g_def_OptionSettingsRegistryKey
+        g_WindowSettingsRegistryKey = g_def_ApplicationRegistryKey & g_def_WindowSettingsRegistryKey
 
         ' End stops the whole process, not just this form.
         If Not GetServerConfig() Then

@@ -148,8 +148,8 @@ Module UiTest
 
     ''' <summary>Wipes the stored profile and password, under the program's own registry keys.</summary>
     Public Sub ResetProfile()
-        g_OptionSettingsRegistryKey = "Software\BRADARO\IBB\\Settings\Option\"
-        g_WindowSettingsRegistryKey = "Software\BRADARO\IBB\\Settings\Window\"
+        g_OptionSettingsRegistryKey = g_def_ApplicationRegistryKey & g_def_OptionSettingsRegistryKey
+        g_WindowSettingsRegistryKey = g_def_ApplicationRegistryKey & g_def_WindowSettingsRegistryKey
         g_Name = ""
         InitializeUserProfile()
     End Sub
