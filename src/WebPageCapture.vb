@@ -22,7 +22,7 @@ Public Class WebPageCapture
     ''' capture failed.
     ''' </summary>
     Public Function Capture() As Bitmap
-        Dim thrd As Thread = New Thread(New ThreadStart(AddressOf Me.Capture_Interal))
+        Dim thrd As Thread = New Thread(New ThreadStart(AddressOf Me.Capture_Internal))
         thrd.SetApartmentState(ApartmentState.STA)
         thrd.Start()
         thrd.Join()
@@ -41,7 +41,7 @@ Public Class WebPageCapture
         End Try
     End Function
 
-    Private Sub Capture_Interal()
+    Private Sub Capture_Internal()
         Dim _WebBrowser As WebBrowser = New WebBrowser
 
         Try

@@ -46,27 +46,27 @@ Partial Public Class frmApplicationCapture
     ''' </summary>
     Private Sub frmApplicationCapture_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim mnupoint(1) As Point
+        Dim corner(1) As Point
         Dim m As Point
         Dim s As Screen
 
         m = New Point(0, 0)
 
         For Each s In System.Windows.Forms.Screen.AllScreens
-            If s.Bounds.X < mnupoint(0).X Then
-                mnupoint(0).X = s.Bounds.X
+            If s.Bounds.X < corner(0).X Then
+                corner(0).X = s.Bounds.X
             End If
 
-            If s.Bounds.Y < mnupoint(0).Y Then
-                mnupoint(0).Y = s.Bounds.Y
+            If s.Bounds.Y < corner(0).Y Then
+                corner(0).Y = s.Bounds.Y
             End If
 
-            If s.Bounds.X + s.Bounds.Width > mnupoint(1).X Then
-                mnupoint(1).X = s.Bounds.X + s.Bounds.Width
+            If s.Bounds.X + s.Bounds.Width > corner(1).X Then
+                corner(1).X = s.Bounds.X + s.Bounds.Width
             End If
 
-            If s.Bounds.Y + s.Bounds.Height > mnupoint(1).Y Then
-                mnupoint(1).Y = s.Bounds.Y + s.Bounds.Height
+            If s.Bounds.Y + s.Bounds.Height > corner(1).Y Then
+                corner(1).Y = s.Bounds.Y + s.Bounds.Height
             End If
 
 
@@ -82,8 +82,8 @@ Partial Public Class frmApplicationCapture
         ' The top-left corner is never positive, so adding its absolute value gives the full span.
         ' Example: a 1920x1080 screen at (-1920,0) and a 2560x1440 screen at (0,0) give 2560 +
         ' 1920 = 4480 by 1440.
-        m_Width = mnupoint(1).X + Math.Abs(mnupoint(0).X)
-        m_Height = mnupoint(1).Y + Math.Abs(mnupoint(0).Y)
+        m_Width = corner(1).X + Math.Abs(corner(0).X)
+        m_Height = corner(1).Y + Math.Abs(corner(0).Y)
         Me.Location = m
         Me.Width = m_Width
         Me.Height = m_Height

@@ -5,7 +5,7 @@ Public Class frmApplicationMobileVerification
 
     Private Const m_def_ResponseSignature As String = "TORBEVIK_IBB"
 
-    Private Sub frmApplicationIpinVerification_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmApplicationMobileVerification_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim w, h As Integer
 
         ' Frame size outside the browser, taken before resizing, so the browser area ends up 425

@@ -190,24 +190,24 @@ Public Class frmApplicationReport
             Exit Sub
         End If
 
-        Dim m_Item As ReportProcessProfileScheme
+        Dim m_Report As ReportProcessProfileScheme
 
-        With m_Item
+        With m_Report
             .Url = m_CcTextBox_Url.Text.Trim
             .Title = m_CcTextBox_Title.Text.Trim
             .Contents = m_CcTextBox_Contents.Text.Trim
         End With
 
-        ReDim m_Item.ProcessFile(m_ListView.Items.Count)
+        ReDim m_Report.ProcessFile(m_ListView.Items.Count)
         For i As Integer = 1 To m_ListView.Items.Count
-            m_Item.ProcessFile(i).Path = m_ListView.Items.Item(i - 1).Text
-            m_Item.ProcessFile(i).Value = IO.Path.GetFileName(m_ListView.Items.Item(i - 1).Text)
-            m_Item.ProcessFile(i).Up_Value = IO.Path.GetFileName(m_ListView.Items.Item(i - 1).Text) & "." & Format(Now, "yyMMddhhmmssff")
-            m_Item.ProcessFile(i).Up_Size = My.Computer.FileSystem.GetFileInfo(m_ListView.Items.Item(i - 1).Text).Length.ToString
+            m_Report.ProcessFile(i).Path = m_ListView.Items.Item(i - 1).Text
+            m_Report.ProcessFile(i).Value = IO.Path.GetFileName(m_ListView.Items.Item(i - 1).Text)
+            m_Report.ProcessFile(i).Up_Value = IO.Path.GetFileName(m_ListView.Items.Item(i - 1).Text) & "." & Format(Now, "yyMMddhhmmssff")
+            m_Report.ProcessFile(i).Up_Size = My.Computer.FileSystem.GetFileInfo(m_ListView.Items.Item(i - 1).Text).Length.ToString
         Next i
 
         Call ResetComponentStatus(False)
-        Dim Result As Boolean = AppendItems(m_Item, False)
+        Dim Result As Boolean = AppendItems(m_Report, False)
         Call ResetComponentStatus(True)
 
         If Not Result Then
@@ -282,14 +282,14 @@ Public Class frmApplicationReport
 
         StateChanged("신고 정보를 등록하고 있습니다...")
 
-        Dim m_WebClient As WebClient = New WebClient
+        Dim m_DataClient As WebClient = New WebClient
         Try
             ServicePointManager.ServerCertificateValidationCallback = AddressOf CertificationCallback
-            m_WebClient.Headers.Add("Content-Type", "application/x-www-form-urlencoded")
+            m_DataClient.Headers.Add("Content-Type", "application/x-www-form-urlencoded")
 
             m_Buffer = System.Text.Encoding.Default.GetBytes(m_Parameter)
-            m_Result = System.Text.Encoding.Default.GetString(m_WebClient.UploadData(g_URL_Data_Insert, "POST", m_Buffer))
-            m_WebClient.Dispose()
+            m_Result = System.Text.Encoding.Default.GetString(m_DataClient.UploadData(g_URL_Data_Insert, "POST", m_Buffer))
+            m_DataClient.Dispose()
 
             If m_Result <> "OK" Then
                 MsgBox("신고 정보 등록에 실패하였습니다!" & vbCrLf & m_Result, MsgBoxStyle.Exclamation)
@@ -303,7 +303,7 @@ Public Class frmApplicationReport
 
             Return True
         Catch ex As Exception
-            m_WebClient.Dispose()
+            m_DataClient.Dispose()
             MsgBox(ex.Message, MsgBoxStyle.Critical)
             Return False
         End Try
@@ -358,18 +358,18 @@ Public Class frmApplicationReport
 
 #Region "파일 처리"
     Private Sub InitializeFileRegister()
-        Dim m_Item(0) As String
+        Dim m_File(0) As String
 
-        If Me.m_Item Is Nothing Then
+        If m_Item Is Nothing Then
             Exit Sub
         End If
 
-        For i As Integer = 0 To Me.m_Item.Length - 1
-            m_Item(0) = Me.m_Item(i)
-            If m_Item(0).Length = 0 Then
+        For i As Integer = 0 To m_Item.Length - 1
+            m_File(0) = m_Item(i)
+            If m_File(0).Length = 0 Then
                 Continue For
             End If
-            AppendFiles(m_Item)
+            AppendFiles(m_File)
         Next i
     End Sub
 
@@ -382,18 +382,18 @@ Public Class frmApplicationReport
     End Sub
 
     Private Sub AppendFiles(ByVal Item() As String)
-        For Each m_Item As String In Item
-            If m_ListView.FindItemWithText(m_Item) Is Nothing Then
-                m_ListView.Items.Add(m_Item)
+        For Each m_File As String In Item
+            If m_ListView.FindItemWithText(m_File) Is Nothing Then
+                m_ListView.Items.Add(m_File)
             Else
-                MsgBox(String.Format("{0} 파일은 이미 추가된 파일입니다.", m_Item), MsgBoxStyle.Exclamation)
+                MsgBox(String.Format("{0} 파일은 이미 추가된 파일입니다.", m_File), MsgBoxStyle.Exclamation)
             End If
         Next
 
     End Sub
 
     Private Sub RemoveFiles()
-        Dim m_Item As ListViewItem
+        Dim m_FileItem As ListViewItem
 
         If m_ListView.Items.Count = 0 Then
             Exit Sub
@@ -407,26 +407,26 @@ Public Class frmApplicationReport
             Exit Sub
         End If
 
-        For Each m_Item In m_ListView.CheckedItems
-            m_ListView.Items.Remove(m_Item)
+        For Each m_FileItem In m_ListView.CheckedItems
+            m_ListView.Items.Remove(m_FileItem)
         Next
 
     End Sub
 
     Private Sub SelectAllFiles()
-        Dim m_Item As ListViewItem
+        Dim m_FileItem As ListViewItem
 
-        For Each m_Item In m_ListView.Items
-            m_Item.Checked = True
+        For Each m_FileItem In m_ListView.Items
+            m_FileItem.Checked = True
         Next
 
     End Sub
 
     Private Sub DeselectAllFiles()
-        Dim m_Item As ListViewItem
+        Dim m_FileItem As ListViewItem
 
-        For Each m_Item In m_ListView.Items
-            m_Item.Checked = False
+        For Each m_FileItem In m_ListView.Items
+            m_FileItem.Checked = False
         Next
 
     End Sub
@@ -440,10 +440,10 @@ Public Class frmApplicationReport
 
         Try
             m_WebClient = New WebClient
-            Dim m_URL As New Uri(url.Trim)
+            Dim m_Uri As New Uri(url.Trim)
             ServicePointManager.ServerCertificateValidationCallback = AddressOf CertificationCallback
             m_Processing = True
-            m_WebClient.UploadFileAsync(m_URL, "POST", path.Trim)
+            m_WebClient.UploadFileAsync(m_Uri, "POST", path.Trim)
             ' UploadFileCompleted clears m_Processing and keeps the upload's error, if any.
             While m_Processing
                 Thread.Sleep(1)

@@ -123,14 +123,14 @@ Public Class frmZipAddressFinder
         ' Removing the sorter keeps rows in the order the service sent them.
         m_ListView.ListViewItemSorter = Nothing
 
-        Dim _URL_Query_Zip As New WebClient
+        Dim _WebClient As New WebClient
 
         Try
-            _URL_Query_Zip.Headers.Add("Content-Type", "application/x-www-form-urlencoded")
+            _WebClient.Headers.Add("Content-Type", "application/x-www-form-urlencoded")
             ' The body and the response both use the system ANSI code page.
             Bytes = System.Text.Encoding.Default.GetBytes(m_QueryFilter)
-            ResponseString = System.Text.Encoding.Default.GetString(_URL_Query_Zip.UploadData(g_URL_Zip, "POST", Bytes))
-            _URL_Query_Zip.Dispose()
+            ResponseString = System.Text.Encoding.Default.GetString(_WebClient.UploadData(g_URL_Zip, "POST", Bytes))
+            _WebClient.Dispose()
 
             arr_r = Split(ResponseString, vbLf) : arr_row = Split(ResponseString, vbCrLf)
             ' Split always gives one element at least: one means no CRLF, and an empty body no data.
@@ -166,7 +166,7 @@ Public Class frmZipAddressFinder
                 End If
             Next
             Call ResetComponentStatus(True)
-        Catch ex As Exception : _URL_Query_Zip.Dispose() : MsgBox(ex.Message, MsgBoxStyle.Critical) : Call ResetComponentStatus(True)
+        Catch ex As Exception : _WebClient.Dispose() : MsgBox(ex.Message, MsgBoxStyle.Critical) : Call ResetComponentStatus(True)
         End Try
     End Sub
 

@@ -364,7 +364,7 @@ Module mdlDefinitions
     Public Function GetUserProfile(ByRef Item As UserProfileStructure) As Boolean
         '사용자 계정 가져오기
 
-        Dim Item00 As Integer
+        Dim Value As Integer
         Dim Settings As RegistryKey = Registry.CurrentUser.OpenSubKey(g_OptionSettingsRegistryKey)
         If Settings Is Nothing Then Settings = Registry.CurrentUser.CreateSubKey(g_OptionSettingsRegistryKey)
         With Settings
@@ -387,29 +387,29 @@ Module mdlDefinitions
             Next
 
             '유해정보신고
-            If IsNumeric(Registered(1).Trim) Then Item00 = Val(Registered(1).Trim) Else Item00 = 0
-            If Item00 < 0 Or Item00 > 2 Then Item00 = 0
-            Item.PetitionType = Item00
+            If IsNumeric(Registered(1).Trim) Then Value = Val(Registered(1).Trim) Else Value = 0
+            If Value < 0 Or Value > 2 Then Value = 0
+            Item.PetitionType = Value
             Item.OrganizationName = Registered(2).Trim
             Item.Name = Registered(3).Trim
-            If IsNumeric(Registered(4).Trim) Then Item00 = Val(Registered(4).Trim) Else Item00 = 0
-            If Item00 < 0 Or Item00 > 2 Then Item00 = 0
-            Item.Sex = Item00
-            If IsNumeric(Registered(5).Trim) Then Item00 = Val(Registered(5).Trim) Else Item00 = 0
-            If Item00 < 0 Or Item00 > 9 Then Item00 = 0
-            Item.Ages = Item00
+            If IsNumeric(Registered(4).Trim) Then Value = Val(Registered(4).Trim) Else Value = 0
+            If Value < 0 Or Value > 2 Then Value = 0
+            Item.Sex = Value
+            If IsNumeric(Registered(5).Trim) Then Value = Val(Registered(5).Trim) Else Value = 0
+            If Value < 0 Or Value > 9 Then Value = 0
+            Item.Ages = Value
             If IsDate(Registered(6).Trim) Then Item.BirthDate = Registered(6).Trim Else Item.BirthDate = Now.ToString()
-            If IsNumeric(Registered(7).Trim) Then Item00 = Val(Registered(7).Trim) Else Item00 = 0
-            Item.NotifiedByMail = Item00 = 1
-            If IsNumeric(Registered(8).Trim) Then Item00 = Val(Registered(8).Trim) Else Item00 = 0
-            Item.NotifiedBySms = Item00 = 1
-            If IsNumeric(Registered(9).Trim) Then Item00 = Val(Registered(9).Trim) Else Item00 = 0
-            Item.NotifiedByLetter = Item00 = 1
+            If IsNumeric(Registered(7).Trim) Then Value = Val(Registered(7).Trim) Else Value = 0
+            Item.NotifiedByMail = Value = 1
+            If IsNumeric(Registered(8).Trim) Then Value = Val(Registered(8).Trim) Else Value = 0
+            Item.NotifiedBySms = Value = 1
+            If IsNumeric(Registered(9).Trim) Then Value = Val(Registered(9).Trim) Else Value = 0
+            Item.NotifiedByLetter = Value = 1
 
             '사용자계정
             Item.Password = Registered(10).Trim
-            If IsNumeric(Registered(11).Trim) Then Item00 = Val(Registered(11).Trim) Else Item00 = 0
-            Item.HintKey = Item00
+            If IsNumeric(Registered(11).Trim) Then Value = Val(Registered(11).Trim) Else Value = 0
+            Item.HintKey = Value
             Item.Answer = Registered(12).Trim
 
             '주소
