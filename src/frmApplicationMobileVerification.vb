@@ -49,12 +49,10 @@ Public Class frmApplicationMobileVerification
             '시그너처 비교
             If Values(0) <> m_def_ResponseSignature Then Exit Sub
 
-            Dim strReturnMsg As String = Values(1).Trim()
-            If strReturnMsg = "OK" Then
-                Dim listTemp As String = Values(2).Trim()
+            If Values(1).Trim() = "OK" Then
                 ' The third part reads name-flag-number; "X-1-9" gives name X, verified True,
                 ' number 9.
-                Values = listTemp.Split(New Char() {"-"})
+                Values = Values(2).Trim().Split(New Char() {"-"})
                 g_Name = Values(0)
                 g_Ipin = IIf(Values(1) = "1", True, False)
                 g_IpinNo = Values(2)

@@ -44,7 +44,7 @@ Public Class frmApplicationPaint
 
             '------------------------------------------------------------------------------
             ' 화면을 임시폴더에 저장한다.
-            Dim objForm As Form, sImageFile As String, m_arrFilePath(0) As String
+            Dim objForm As frmApplicationReport, sImageFile As String, m_arrFilePath(0) As String
 
             '화면캡쳐 후 첨부하기
             sImageFile = Path.GetTempPath & "IBB-" & Format(Now, "yyyyMMddHHmmss") & ".jpg"
@@ -59,8 +59,8 @@ Public Class frmApplicationPaint
                 ' The report form receives a one-element array holding the saved file and the URL
                 ' given to this form.
                 m_arrFilePath(0) = sImageFile
-                DirectCast(objForm, frmApplicationReport).Item = m_arrFilePath
-                DirectCast(objForm, frmApplicationReport).URL = m_URL
+                objForm.Item = m_arrFilePath
+                objForm.URL = m_URL
                 ' Show is modeless, so the report form stays open after this dialog closes below.
                 objForm.Show()
                 objForm.BringToFront()
@@ -177,8 +177,8 @@ Public Class frmApplicationPaint
 
         ' "/" is floating division, so 25 / 100 gives 0.25, not 0. For example, a 1920 x 1080
         ' image at 50% gives a 960 x 540 form, and the fractional result is rounded when assigned.
-        Me.Height = CDbl(m_PictureBox.Image.Size.Height) * (index / 100)
-        Me.Width = CDbl(m_PictureBox.Image.Size.Width) * (index / 100)
+        Me.Height = m_PictureBox.Image.Size.Height * (index / 100)
+        Me.Width = m_PictureBox.Image.Size.Width * (index / 100)
 
         ' The form is clamped to the working area. For example, a 1080-high image at 100% on a
         ' 1040-high area becomes 1040.

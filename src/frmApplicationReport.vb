@@ -275,9 +275,9 @@ Public Class frmApplicationReport
         m_Parameter = m_Parameter & "&cont=" & UrlEncode_EUCKR(Db2SpecialCharacters(Item.Contents))
 
         For i As Integer = 1 To Item.ProcessFile.Count - 1
-            m_Parameter = m_Parameter & "&" & "upload_filename" & CType(i - 1, String) & "=" & Db2SpecialCharacters(Item.ProcessFile(i).Value)
-            m_Parameter = m_Parameter & "&" & "upload_realname" & CType(i - 1, String) & "=" & Db2SpecialCharacters(Item.ProcessFile(i).Up_Value)
-            m_Parameter = m_Parameter & "&" & "upload_size" & CType(i - 1, String) & "=" & Db2SpecialCharacters(Item.ProcessFile(i).Up_Size)
+            m_Parameter = m_Parameter & "&" & "upload_filename" & (i - 1) & "=" & Db2SpecialCharacters(Item.ProcessFile(i).Value)
+            m_Parameter = m_Parameter & "&" & "upload_realname" & (i - 1) & "=" & Db2SpecialCharacters(Item.ProcessFile(i).Up_Value)
+            m_Parameter = m_Parameter & "&" & "upload_size" & (i - 1) & "=" & Db2SpecialCharacters(Item.ProcessFile(i).Up_Size)
         Next i
 
         StateChanged("신고 정보를 등록하고 있습니다...")

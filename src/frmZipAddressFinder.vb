@@ -132,7 +132,7 @@ Public Class frmZipAddressFinder
             ResponseString = System.Text.Encoding.Default.GetString(_WebClient.UploadData(g_URL_Zip, "POST", Bytes))
             _WebClient.Dispose()
 
-            arr_r = Split(ResponseString, vbLf) : arr_row = Split(ResponseString, vbCrLf)
+            arr_row = Split(ResponseString, vbCrLf)
             ' Split always gives one element at least: one means no CRLF, and an empty body no data.
             If arr_row.Count < 2 Then
                 arr_row = Split(ResponseString, vbLf)

@@ -637,16 +637,14 @@ Module mdlDefinitions
     Public Function SecureDecrypt(ByVal Key As String, ByVal Expression As String, ByRef Data As String) As Boolean
         If Key.Length = 0 Or Expression.Length = 0 Then Return False
         Try
-            Dim DataArray(Expression.Length) As Byte
             Dim KeyArray() As Byte = Encoding.UTF8.GetBytes(Key.Substring(0, 8))
-            DataArray = Convert.FromBase64String(Expression)
-            Dim TextEncoding As Encoding = Encoding.UTF8
+            Dim DataArray() As Byte = Convert.FromBase64String(Expression)
             Dim Provider As New DESCryptoServiceProvider
             Dim Buffer As New MemoryStream
             Dim Crypto As New CryptoStream(Buffer, Provider.CreateDecryptor(KeyArray, m_InitializationVector), CryptoStreamMode.Write)
             Crypto.Write(DataArray, 0, DataArray.Length)
             Crypto.FlushFinalBlock()
-            Data = TextEncoding.GetString(Buffer.ToArray)
+            Data = Encoding.UTF8.GetString(Buffer.ToArray)
             Return True
         Catch ex As Exception
             Return False
