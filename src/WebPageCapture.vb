@@ -114,49 +114,49 @@ Public Class WebPageCapture
 
         Dim i As Integer
         Dim Text_Quote As String
-        Dim TextArray As String()
-        Dim TextArray2 As String()
+        Dim FrameTags As String()
+        Dim SrcParts As String()
         Dim _WebBrowser As WebBrowser = New WebBrowser
 
         ' Element 0 is text before the first tag, so the loop starts at 1; "<frameset" also
         ' splits.
-        TextArray = Split(DocumentText.ToLower.Trim, "<frame")
+        FrameTags = Split(DocumentText.ToLower.Trim, "<frame")
 
-        For i = LBound(TextArray) + 1 To UBound(TextArray)
+        For i = LBound(FrameTags) + 1 To UBound(FrameTags)
 
-            If TextArray(i) <> "" And InStr(TextArray(i), "src") > 0 Then
+            If FrameTags(i) <> "" And InStr(FrameTags(i), "src") > 0 Then
 
-                TextArray2 = Split(TextArray(i).Trim.Replace(" =", "=").Replace("= ", "="), "src=")
+                SrcParts = Split(FrameTags(i).Trim.Replace(" =", "=").Replace("= ", "="), "src=")
 
-                If UBound(TextArray2) > 0 Then
+                If UBound(SrcParts) > 0 Then
 
                     ' A quoted value ends at the matching quote, an unquoted one at the first
                     ' space.
-                    Text_Quote = Mid(TextArray2(1).Trim, 1, 1)
+                    Text_Quote = Mid(SrcParts(1).Trim, 1, 1)
 
                     If Text_Quote = """" Or Text_Quote = "'" Then
-                        TextArray2(1) = Mid(TextArray2(1), 2)
-                        TextArray2 = Split(TextArray2(1).Trim, Text_Quote)
+                        SrcParts(1) = Mid(SrcParts(1), 2)
+                        SrcParts = Split(SrcParts(1).Trim, Text_Quote)
                     Else
-                        TextArray2 = Split(TextArray2(1).Trim, " ")
+                        SrcParts = Split(SrcParts(1).Trim, " ")
                     End If
 
                     ' The value was found in lowercase text; this takes the original casing from
                     ' its first occurrence.
-                    TextArray2(0) = Mid(DocumentText, InStr(DocumentText.ToLower, TextArray2(0)), TextArray2(0).Length)
+                    SrcParts(0) = Mid(DocumentText, InStr(DocumentText.ToLower, SrcParts(0)), SrcParts(0).Length)
 
                     ' "/top.html" under host "a.b" gives "a.b/top.html", with no scheme; any other
                     ' source is resolved against the frameset's own address, as a browser does.
-                    If Mid(TextArray2(0).Trim, 1, 1) = "/" Then
-                        TextArray2(0) = GetDomain(URL) + TextArray2(0).Trim
+                    If Mid(SrcParts(0).Trim, 1, 1) = "/" Then
+                        SrcParts(0) = GetDomain(URL) + SrcParts(0).Trim
                     Else
-                        TextArray2(0) = New Uri(New Uri(IIf(InStr(URL, "//") = 0, "http://" + URL, URL)), TextArray2(0).Trim).AbsoluteUri
+                        SrcParts(0) = New Uri(New Uri(IIf(InStr(URL, "//") = 0, "http://" + URL, URL)), SrcParts(0).Trim).AbsoluteUri
                     End If
 
-                    If InStr(TextArray2(0).Trim.ToLower, ".naver.com/") > 0 Then
-                        _WebBrowser.Navigate(TextArray2(0).Trim, "_self", Nothing, "Referer: http://search.naver.com/" & vbCrLf)
+                    If InStr(SrcParts(0).Trim.ToLower, ".naver.com/") > 0 Then
+                        _WebBrowser.Navigate(SrcParts(0).Trim, "_self", Nothing, "Referer: http://search.naver.com/" & vbCrLf)
                     Else
-                        _WebBrowser.Navigate(TextArray2(0).Trim)
+                        _WebBrowser.Navigate(SrcParts(0).Trim)
                     End If
 
                     While Not _WebBrowser.ReadyState = WebBrowserReadyState.Complete
@@ -168,7 +168,7 @@ Public Class WebPageCapture
                     If m_Width < _WebBrowser.Document.Body.ScrollRectangle.Width Then m_Width = _WebBrowser.Document.Body.ScrollRectangle.Width
                     If m_Height < _WebBrowser.Document.Body.ScrollRectangle.Height Then m_Height = _WebBrowser.Document.Body.ScrollRectangle.Height
 
-                    If InStr(_WebBrowser.DocumentText.ToLower, "<frame") > 0 Then GetFrame(TextArray2(0).Trim, _WebBrowser.DocumentText)
+                    If InStr(_WebBrowser.DocumentText.ToLower, "<frame") > 0 Then GetFrame(SrcParts(0).Trim, _WebBrowser.DocumentText)
                 End If
             End If
         Next

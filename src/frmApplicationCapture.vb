@@ -303,12 +303,12 @@ Partial Public Class frmApplicationCapture
 
         'ControlType.Edit => 웹주소 창
         'ControlType.Document => 웹문서
-        Dim SearchSubject1 As New PropertyCondition(AutomationElement.ClassNameProperty, "ReBarWindow32")
+        Dim ReBarSubject As New PropertyCondition(AutomationElement.ClassNameProperty, "ReBarWindow32")
         ' The address Edit is searched only under the ReBarWindow32 toolbar child.
-        Dim SearchBar1 As AutomationElement = element.FindFirst(TreeScope.Children, SearchSubject1)
+        Dim ReBar As AutomationElement = element.FindFirst(TreeScope.Children, ReBarSubject)
 
         Dim SearchSubject As New PropertyCondition(AutomationElement.ControlTypeProperty, ControlType.Edit)
-        SearchBar = SearchBar1.FindFirst(TreeScope.Subtree, SearchSubject)
+        SearchBar = ReBar.FindFirst(TreeScope.Subtree, SearchSubject)
 
         Dim vp As ValuePattern = SearchBar.GetCurrentPattern(ValuePattern.Pattern)
         Return vp.Current.Value.ToString()

@@ -53,10 +53,10 @@ Public Class frmApplicationIpinVerification
             If responseElements(0) = m_def_ResponseSignature Then
                 Select Case responseElements(1).Trim
                     Case "OK"
-                        Dim tmp As String() = responseElements(2).Trim.Split(New Char() {"-"c})
-                        g_Name = tmp(0)
-                        g_Ipin = IIf(tmp(1) = "1", True, False)
-                        g_IpinNo = tmp(2)
+                        Dim payload As String() = responseElements(2).Trim.Split(New Char() {"-"c})
+                        g_Name = payload(0)
+                        g_Ipin = IIf(payload(1) = "1", True, False)
+                        g_IpinNo = payload(2)
                         responseResult = True
                     Case Else
                         responseResult = False
